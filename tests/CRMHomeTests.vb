@@ -13,8 +13,7 @@ Public Class CRMHomeTests
 
     <Fact>
     Public Sub LaysOutTheContentPage()
-        Dim page As String = Nothing
-        site.SignIn("john smith", "sales manager", page).Dispose()
+        Dim page = site.SignIn("john smith", "sales manager")
         Assert.Matches("<title>\s*Customer Relationship Management\s*</title>", page)
         Assert.Matches("custom.css"" rel=""stylesheet"" />\s*<link href=""../CSS/jquery.datetimepicker.css""", page)
         Assert.Matches("pagination.css"" rel=""stylesheet"" type=""text/css"" />\s*</head>\s*" &
@@ -24,18 +23,17 @@ Public Class CRMHomeTests
 
     <Fact>
     Public Sub ShowsTheSignedInUser()
-        Dim page As String = Nothing
-        site.SignIn("john smith", "sales manager", page).Dispose()
+        Dim page = site.SignIn("john smith", "sales manager")
         Assert.Matches("<span>John Smith</span><br />\s*<span class=""TextNormal"">\s*Sales Manager\s*</span>John Smith\s*<input", page)
-        site.SignIn("", "sales manager", page).Dispose()
+        page = site.SignIn("", "sales manager")
         Assert.Matches("<span></span><br />\s*<span class=""TextNormal"">\s*Sales Manager\s*</span>\s*<input", page)
     End Sub
 
     <Fact>
     Public Sub ServesPageMethods()
-        Dim page As String = Nothing
-        Using client = site.SignIn("john smith", "sales manager", page)
-            Assert.Contains("PageMethods.set_path(""/CRM/Default.aspx"");", page)
+        Dim page = site.SignIn("john smith", "sales manager")
+        Assert.Contains("PageMethods.set_path(""/CRM/Default.aspx"");", page)
+        Using client As New Net.Http.HttpClient()
             Dim script = WebUtility.HtmlDecode(Regex.Match(page, "src=""(/ScriptResource\.axd[^""]+)""").Groups(1).Value)
             Dim response = client.GetAsync(Site.Address & script).Result
             Assert.Equal(HttpStatusCode.OK, response.StatusCode)

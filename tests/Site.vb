@@ -23,12 +23,12 @@ Public Class Site
         Throw New TimeoutException("The site did not start.")
     End Sub
 
-    ' Signs in through the stand-in, keeping its cookies, and returns the client and the page it opens.
-    Public Function SignIn(userName As String, designation As String, ByRef page As String) As HttpClient
-        Dim client As New HttpClient()
-        page = client.GetStringAsync(Address & "/stubs/Login.aspx?UserName=" & Uri.EscapeDataString(userName) &
-                                     "&Designation=" & Uri.EscapeDataString(designation)).Result
-        Return client
+    ' Signs in through the stand-in, keeping its cookies, and returns the page it opens.
+    Public Function SignIn(userName As String, designation As String) As String
+        Using client As New HttpClient()
+            Return client.GetStringAsync(Address & "/stubs/Login.aspx?UserName=" & Uri.EscapeDataString(userName) &
+                                         "&Designation=" & Uri.EscapeDataString(designation)).Result
+        End Using
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
